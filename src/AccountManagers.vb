@@ -1,0 +1,2 @@
+Partial Class AccountManagers
+End Class

@@ -1,0 +1,3 @@
+Partial Class AccountPaymentMethods
+
+End Class
