@@ -1,5 +1,5 @@
 Imports System.Runtime.Serialization
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 
 '''<summary>

@@ -1,9 +1,9 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Data.Entity.Core.EntityClient
 Imports System.ComponentModel
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization

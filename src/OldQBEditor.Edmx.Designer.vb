@@ -1,13 +1,13 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 '''<summary>
 '''There are no comments for RenbeVio.Accounting.DataEntities.DAAdminEntities in the schema.
 '''</summary>
 Partial Public Class DAAdminEntities
-    Inherits Global.System.Data.Objects.ObjectContext
+    Inherits Global.System.Data.Entity.Core.Objects.ObjectContext
     '''<summary>
     '''Initializes a new DAAdminEntities object using the connection string found in the 'DAAdminEntities' section of the application configuration file.
     '''</summary>
@@ -25,48 +25,48 @@ Partial Public Class DAAdminEntities
     '''<summary>
     '''Initialize a new DAAdminEntities object.
     '''</summary>
-    Public Sub New(ByVal connection As Global.System.Data.EntityClient.EntityConnection)
+    Public Sub New(ByVal connection As Global.System.Data.Entity.Core.EntityClient.EntityConnection)
         MyBase.New(connection, "DAAdminEntities")
     End Sub
 
     '''<summary>
     '''There are no comments for DACompany in the schema.
     '''</summary>
-    Public ReadOnly Property DACompany() As Global.System.Data.Objects.ObjectQuery(Of DACompany)
+    Public ReadOnly Property DACompany() As Global.System.Data.Entity.Core.Objects.ObjectQuery(Of DACompany)
         Get
             If (Me._DACompany Is Nothing) Then
-                Me._DACompany = MyBase.CreateQuery(Of DACompany)("[DACompany]", New Global.System.Data.Objects.ObjectParameter(-1) {})
+                Me._DACompany = MyBase.CreateQuery(Of DACompany)("[DACompany]", New Global.System.Data.Entity.Core.Objects.ObjectParameter(-1) {})
             End If
             Return Me._DACompany
         End Get
     End Property
-    Private _DACompany As Global.System.Data.Objects.ObjectQuery(Of DACompany)
+    Private _DACompany As Global.System.Data.Entity.Core.Objects.ObjectQuery(Of DACompany)
 
     '''<summary>
     '''There are no comments for DAUser in the schema.
     '''</summary>
-    Public ReadOnly Property DAUser() As Global.System.Data.Objects.ObjectQuery(Of DAUser)
+    Public ReadOnly Property DAUser() As Global.System.Data.Entity.Core.Objects.ObjectQuery(Of DAUser)
         Get
             If (Me._DAUser Is Nothing) Then
-                Me._DAUser = MyBase.CreateQuery(Of DAUser)("[DAUser]", New Global.System.Data.Objects.ObjectParameter(-1) {})
+                Me._DAUser = MyBase.CreateQuery(Of DAUser)("[DAUser]", New Global.System.Data.Entity.Core.Objects.ObjectParameter(-1) {})
             End If
             Return Me._DAUser
         End Get
     End Property
-    Private _DAUser As Global.System.Data.Objects.ObjectQuery(Of DAUser)
+    Private _DAUser As Global.System.Data.Entity.Core.Objects.ObjectQuery(Of DAUser)
 
     '''<summary>
     '''There are no comments for LocateLog in the schema.
     '''</summary>
-    Public ReadOnly Property LocateLog() As Global.System.Data.Objects.ObjectQuery(Of LocateLog)
+    Public ReadOnly Property LocateLog() As Global.System.Data.Entity.Core.Objects.ObjectQuery(Of LocateLog)
         Get
             If (Me._LocateLog Is Nothing) Then
-                Me._LocateLog = MyBase.CreateQuery(Of LocateLog)("[LocateLog]", New Global.System.Data.Objects.ObjectParameter(-1) {})
+                Me._LocateLog = MyBase.CreateQuery(Of LocateLog)("[LocateLog]", New Global.System.Data.Entity.Core.Objects.ObjectParameter(-1) {})
             End If
             Return Me._LocateLog
         End Get
     End Property
-    Private _LocateLog As Global.System.Data.Objects.ObjectQuery(Of LocateLog)
+    Private _LocateLog As Global.System.Data.Entity.Core.Objects.ObjectQuery(Of LocateLog)
 
     '''<summary>
     '''There are no comments for DACompany in the schema.
@@ -95,9 +95,9 @@ End Class
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="DAAdminModel", Name:="DACompany")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="DAAdminModel", Name:="DACompany")>  _
 Partial Public Class DACompany
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     '''Create a new DACompany object.
     '''</summary>
@@ -113,7 +113,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     Public Property BSCompany_ID() As Integer
         Get
             Return Me._BSCompany_ID
@@ -129,7 +129,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CallCenterWaitWarning() As Global.System.Nullable(Of Integer)
         Get
             Return Me._CallCenterWaitWarning
@@ -145,7 +145,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoActive() As Global.System.Nullable(Of Boolean)
         Get
             Return Me._CoActive
@@ -161,7 +161,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoAddress1() As String
         Get
             Return Me._CoAddress1
@@ -177,7 +177,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoAddress2() As String
         Get
             Return Me._CoAddress2
@@ -193,7 +193,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoAltBillType() As String
         Get
             Return Me._CoAltBillType
@@ -209,7 +209,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoAltCCExpDate() As Global.System.Nullable(Of Date)
         Get
             Return Me._CoAltCCExpDate
@@ -225,7 +225,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoAltCCNum() As String
         Get
             Return Me._CoAltCCNum
@@ -241,7 +241,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoBillType() As String
         Get
             Return Me._CoBillType
@@ -257,7 +257,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoCCExpDate() As Global.System.Nullable(Of Date)
         Get
             Return Me._CoCCExpDate
@@ -273,7 +273,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoCCNum() As String
         Get
             Return Me._CoCCNum
@@ -289,7 +289,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoCity() As String
         Get
             Return Me._CoCity
@@ -305,7 +305,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoContact() As String
         Get
             Return Me._CoContact
@@ -321,7 +321,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoCountry() As String
         Get
             Return Me._CoCountry
@@ -337,7 +337,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoDatabase() As String
         Get
             Return Me._CoDatabase
@@ -353,7 +353,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoDAUserCount() As Global.System.Nullable(Of Short)
         Get
             Return Me._CoDAUserCount
@@ -369,7 +369,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoEmail() As String
         Get
             Return Me._CoEmail
@@ -385,7 +385,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoFax() As String
         Get
             Return Me._CoFax
@@ -401,7 +401,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoMainSQL() As String
         Get
             Return Me._CoMainSQL
@@ -417,7 +417,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoName() As String
         Get
             Return Me._CoName
@@ -433,7 +433,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoNextBillingDate() As Global.System.Nullable(Of Date)
         Get
             Return Me._CoNextBillingDate
@@ -449,7 +449,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoOptions() As Global.System.Nullable(Of Integer)
         Get
             Return Me._CoOptions
@@ -465,7 +465,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoOrigStartDate() As Global.System.Nullable(Of Date)
         Get
             Return Me._CoOrigStartDate
@@ -481,7 +481,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoPagerEmail() As String
         Get
             Return Me._CoPagerEmail
@@ -497,7 +497,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoPhone() As String
         Get
             Return Me._CoPhone
@@ -513,7 +513,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoReportSQL() As String
         Get
             Return Me._CoReportSQL
@@ -529,7 +529,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoReportURL() As String
         Get
             Return Me._CoReportURL
@@ -545,7 +545,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoState() As String
         Get
             Return Me._CoState
@@ -561,7 +561,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property CoZip() As String
         Get
             Return Me._CoZip
@@ -577,7 +577,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property DAAUser_ID() As Global.System.Nullable(Of Integer)
         Get
             Return Me._DAAUser_ID
@@ -593,7 +593,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property DALevel() As Global.System.Nullable(Of Short)
         Get
             Return Me._DALevel
@@ -609,7 +609,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
     Public Property ServerSideGPS() As Boolean
         Get
             Return Me._ServerSideGPS
@@ -625,7 +625,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property ThirdPartyAccessId() As Global.System.Nullable(Of Integer)
         Get
             Return Me._ThirdPartyAccessId
@@ -641,7 +641,7 @@ Partial Public Class DACompany
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property TowMagicID() As Global.System.Nullable(Of Integer)
         Get
             Return Me._TowMagicID
@@ -661,9 +661,9 @@ End Class
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="AccountDBModel", Name:="LineItems")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="AccountDBModel", Name:="LineItems")>  _
 Partial Public Class LineItems
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     '''Create a new LineItems object.
     '''</summary>
@@ -683,7 +683,7 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     Public Property LineItemId() As Integer
         Get
             Return Me._LineItemId
@@ -699,7 +699,7 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
     Public Property ItemPrice() As Decimal
         Get
             Return Me._ItemPrice
@@ -715,7 +715,7 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
     Public Property CreatedDate() As Date
         Get
             Return Me._CreatedDate
@@ -731,7 +731,7 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
     Public Property CreatedBy() As System.Guid
         Get
             Return Me._CreatedBy
@@ -747,7 +747,7 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property ServiceName() As String
         Get
             Return Me._ServiceName
@@ -763,7 +763,7 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property QBProductId() As String
         Get
             Return Me._QBProductId
@@ -779,7 +779,7 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property Comments() As String
         Get
             Return Me._Comments
@@ -796,15 +796,15 @@ Partial Public Class LineItems
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("AccountDBModel", "FK_LineItems_Invoices", "Invoices"),  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("AccountDBModel", "FK_LineItems_Invoices", "Invoices"),  _
      Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute()>  _
     Public Property Invoices() As Invoices
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices").Value
         End Get
         Set(ByVal value As Invoices)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices").Value = value
         End Set
     End Property
     '''<summary>
@@ -812,13 +812,13 @@ Partial Public Class LineItems
     '''</summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property InvoicesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of Invoices)
+    Public Property InvoicesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Invoices)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of Invoices))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of Invoices))
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of Invoices)("AccountDBModel.FK_LineItems_Invoices", "Invoices", value)
             End If
         End Set
     End Property
@@ -829,13 +829,13 @@ Partial Public Class LineItems
     <Global.System.xml.serialization.XmlIgnore(), _
      global.System.xml.serialization.SoapIgnore(), _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("AccountDBModel", "AccountPaymentMethodsLineItems", "AccountPaymentMethods")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("AccountDBModel", "AccountPaymentMethodsLineItems", "AccountPaymentMethods")>  _
     Public Property AccountPaymentMethods() As AccountPaymentMethods
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods").Value
         End Get
         Set(ByVal value As AccountPaymentMethods)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods").Value = value
         End Set
     End Property
     '''<summary>
@@ -843,13 +843,13 @@ Partial Public Class LineItems
     '''</summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property AccountPaymentMethodsReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of AccountPaymentMethods)
+    Public Property AccountPaymentMethodsReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of AccountPaymentMethods)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of AccountPaymentMethods))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of AccountPaymentMethods))
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of AccountPaymentMethods)("AccountDBModel.AccountPaymentMethodsLineItems", "AccountPaymentMethods", value)
             End If
         End Set
     End Property
@@ -860,25 +860,25 @@ Partial Public Class LineItems
     <Global.System.xml.serialization.XmlIgnore(), _
      global.System.xml.serialization.SoapIgnore(), _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("AccountDBModel", "AccountServicesLineItems", "AccountServices")> Public Property AccountServices() As AccountServices
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("AccountDBModel", "AccountServicesLineItems", "AccountServices")> Public Property AccountServices() As AccountServices
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices").Value
         End Get
         Set(ByVal value As AccountServices)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices").Value = value
         End Set
     End Property
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
-     Global.System.Runtime.Serialization.DataMemberAttribute()> Public Property AccountServicesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of AccountServices)
+     Global.System.Runtime.Serialization.DataMemberAttribute()> Public Property AccountServicesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of AccountServices)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of AccountServices))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of AccountServices))
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of AccountServices)("AccountDBModel.AccountServicesLineItems", "AccountServices", value)
             End If
         End Set
     End Property

@@ -1,5 +1,5 @@
-Imports System.Data.Objects
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.EntityClient
 
 Public Partial Class DACompanyEntities
     Inherits ObjectContext

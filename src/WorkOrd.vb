@@ -1,11 +1,11 @@
 '''<summary>
 ''' No Metadata Documentation available.
 '''</summary>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="DADB_0Model", Name:="WorkOrd"),
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="DADB_0Model", Name:="WorkOrd"),
 Global.System.Runtime.Serialization.DataContractAttribute([IsReference]:=True),
 Global.System.Serializable()>
 Public Class WorkOrd
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     ''' Create a new WorkOrd object.
     '''</summary>
@@ -27,7 +27,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Auction_ID As Global.System.Nullable(Of Integer)
         Get
@@ -47,7 +47,7 @@ Public Class WorkOrd
             ' For a nullable value type, SetValidValue returns the value unchanged, Nothing
             ' included. No range is enforced here, so any Integer is accepted. The same holds for
             ' every nullable numeric, Boolean and Date setter in this class.
-            _Auction_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _Auction_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ' ReportPropertyChanged must run after the assignment. It marks the property modified
             ' for an attached object and raises PropertyChanged for bound listeners. This class
             ' inherits from EntityObject, which reports its own changes, so a write that skips
@@ -65,7 +65,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CallTaker_ID As Global.System.Nullable(Of Integer)
         Get
@@ -73,7 +73,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("CallTaker_ID")
-            _CallTaker_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _CallTaker_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("CallTaker_ID")
         End Set
     End Property
@@ -81,7 +81,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=False),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Company_ID As Integer
         Get
@@ -92,7 +92,7 @@ Public Class WorkOrd
             ' Company_ID is marked IsNullable:=False and typed Integer, so it can never hold
             ' Nothing. SetValidValue passes any Integer through unchanged, 0 and negative values
             ' included. Nothing here checks that the value names an existing company.
-            _Company_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _Company_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("Company_ID")
         End Set
     End Property
@@ -104,7 +104,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ContactName As String
         Get
@@ -117,7 +117,7 @@ Public Class WorkOrd
             ' string is kept as an empty string, separate from Nothing. The string is not trimmed
             ' and its length is not checked here. The same holds for every string setter in this
             ' class.
-            _ContactName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _ContactName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("ContactName")
         End Set
     End Property
@@ -125,7 +125,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ContactOther As String
         Get
@@ -133,7 +133,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("ContactOther")
-            _ContactOther = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _ContactOther = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("ContactOther")
         End Set
     End Property
@@ -141,7 +141,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ContactPhone As String
         Get
@@ -149,7 +149,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("ContactPhone")
-            _ContactPhone = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _ContactPhone = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("ContactPhone")
         End Set
     End Property
@@ -157,7 +157,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DDCall_ID As Global.System.Nullable(Of Integer)
         Get
@@ -165,7 +165,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("DDCall_ID")
-            _DDCall_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _DDCall_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("DDCall_ID")
         End Set
     End Property
@@ -173,7 +173,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisAddr As String
         Get
@@ -184,7 +184,7 @@ Public Class WorkOrd
             ' Every string setter in this class stores the text as given: no trimming, no case
             ' change, no length check. Two addresses that differ only in spaces or case are
             ' different values here.
-            _DisAddr = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _DisAddr = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("DisAddr")
         End Set
     End Property
@@ -192,7 +192,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisCity As String
         Get
@@ -200,7 +200,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("DisCity")
-            _DisCity = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _DisCity = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("DisCity")
         End Set
     End Property
@@ -208,7 +208,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisCounty As String
         Get
@@ -216,7 +216,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("DisCounty")
-            _DisCounty = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _DisCounty = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("DisCounty")
         End Set
     End Property
@@ -224,7 +224,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisLat As Global.System.Nullable(Of Single)
         Get
@@ -236,7 +236,7 @@ Public Class WorkOrd
             ' neighbouring Single values is 2^-18, about 0.0000038 degrees, so a latitude near
             ' 45.0 is rounded to roughly 0.4 m on assignment. Digits beyond that are lost and do
             ' not come back when the value is read.
-            _DisLat = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _DisLat = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("DisLat")
         End Set
     End Property
@@ -244,7 +244,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisLocName As String
         Get
@@ -252,7 +252,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("DisLocName")
-            _DisLocName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _DisLocName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("DisLocName")
         End Set
     End Property
@@ -260,7 +260,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisLong As Global.System.Nullable(Of Single)
         Get
@@ -271,7 +271,7 @@ Public Class WorkOrd
             ' Between 64 and 128 the Single gap is 2^-17, about 0.0000076 degrees. A longitude
             ' near 90.0 in either sign is therefore rounded to about 0.6 m at 45 degrees of
             ' latitude. This is coarser than DisLat because the value is larger.
-            _DisLong = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _DisLong = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("DisLong")
         End Set
     End Property
@@ -279,7 +279,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisState As String
         Get
@@ -287,7 +287,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("DisState")
-            _DisState = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _DisState = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("DisState")
         End Set
     End Property
@@ -295,7 +295,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisZip As String
         Get
@@ -303,7 +303,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("DisZip")
-            _DisZip = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _DisZip = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("DisZip")
         End Set
     End Property
@@ -311,7 +311,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DisZone As Global.System.Nullable(Of Integer)
         Get
@@ -319,7 +319,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("DisZone")
-            _DisZone = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _DisZone = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("DisZone")
         End Set
     End Property
@@ -327,7 +327,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Division_ID As Global.System.Nullable(Of Integer)
         Get
@@ -335,7 +335,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("Division_ID")
-            _Division_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _Division_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("Division_ID")
         End Set
     End Property
@@ -343,7 +343,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ForcedStatus As String
         Get
@@ -351,7 +351,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("ForcedStatus")
-            _ForcedStatus = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _ForcedStatus = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("ForcedStatus")
         End Set
     End Property
@@ -359,7 +359,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IsMobilePhone As Global.System.Nullable(Of Boolean)
         Get
@@ -371,7 +371,7 @@ Public Class WorkOrd
             ' IsMobilePhone Then and If Not IsMobilePhone Then both skip their body when the value
             ' is Nothing, because Not Nothing is still Nothing. Test HasValue first where
             ' "unknown" must be handled apart from False.
-            _IsMobilePhone = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _IsMobilePhone = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("IsMobilePhone")
         End Set
     End Property
@@ -379,7 +379,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LHAddress1 As String
         Get
@@ -387,7 +387,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("LHAddress1")
-            _LHAddress1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _LHAddress1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("LHAddress1")
         End Set
     End Property
@@ -395,7 +395,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LHAddress2 As String
         Get
@@ -403,7 +403,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("LHAddress2")
-            _LHAddress2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _LHAddress2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("LHAddress2")
         End Set
     End Property
@@ -411,7 +411,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LHCity As String
         Get
@@ -419,7 +419,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("LHCity")
-            _LHCity = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _LHCity = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("LHCity")
         End Set
     End Property
@@ -427,7 +427,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LHName As String
         Get
@@ -435,7 +435,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("LHName")
-            _LHName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _LHName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("LHName")
         End Set
     End Property
@@ -443,7 +443,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LHPhone As String
         Get
@@ -451,7 +451,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("LHPhone")
-            _LHPhone = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _LHPhone = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("LHPhone")
         End Set
     End Property
@@ -459,7 +459,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LHState As String
         Get
@@ -467,7 +467,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("LHState")
-            _LHState = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _LHState = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("LHState")
         End Set
     End Property
@@ -475,7 +475,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LHZip As String
         Get
@@ -483,7 +483,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("LHZip")
-            _LHZip = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _LHZip = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("LHZip")
         End Set
     End Property
@@ -491,7 +491,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property NextInvNo As Global.System.Nullable(Of Byte)
         Get
@@ -505,7 +505,7 @@ Public Class WorkOrd
             ' which is Integer arithmetic and does not overflow. Converting that 256 back to Byte
             ' throws OverflowException under Visual Basic's default overflow checking, and the
             ' stored value stays 255.
-            _NextInvNo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _NextInvNo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("NextInvNo")
         End Set
     End Property
@@ -513,7 +513,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property OwnerAddr1 As String
         Get
@@ -521,7 +521,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("OwnerAddr1")
-            _OwnerAddr1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _OwnerAddr1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("OwnerAddr1")
         End Set
     End Property
@@ -529,7 +529,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property OwnerAddr2 As String
         Get
@@ -537,7 +537,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("OwnerAddr2")
-            _OwnerAddr2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _OwnerAddr2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("OwnerAddr2")
         End Set
     End Property
@@ -545,7 +545,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property OwnerCity As String
         Get
@@ -553,7 +553,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("OwnerCity")
-            _OwnerCity = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _OwnerCity = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("OwnerCity")
         End Set
     End Property
@@ -561,7 +561,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property OwnerName As String
         Get
@@ -569,7 +569,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("OwnerName")
-            _OwnerName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _OwnerName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("OwnerName")
         End Set
     End Property
@@ -577,7 +577,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property OwnerPhone As String
         Get
@@ -585,7 +585,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("OwnerPhone")
-            _OwnerPhone = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _OwnerPhone = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("OwnerPhone")
         End Set
     End Property
@@ -593,7 +593,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property OwnerState As String
         Get
@@ -601,7 +601,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("OwnerState")
-            _OwnerState = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _OwnerState = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("OwnerState")
         End Set
     End Property
@@ -609,7 +609,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property OwnerZip As String
         Get
@@ -617,7 +617,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("OwnerZip")
-            _OwnerZip = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _OwnerZip = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("OwnerZip")
         End Set
     End Property
@@ -625,7 +625,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Police_hold As Global.System.Nullable(Of Boolean)
         Get
@@ -635,7 +635,7 @@ Public Class WorkOrd
             ReportPropertyChanging("Police_hold")
             ' Police_hold has the same three states as IsMobilePhone. A Nothing value fails both a
             ' test for True and a test for Not, so check HasValue when the difference matters.
-            _Police_hold = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _Police_hold = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("Police_hold")
         End Set
     End Property
@@ -643,7 +643,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Priority As Global.System.Nullable(Of Integer)
         Get
@@ -651,7 +651,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("Priority")
-            _Priority = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _Priority = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("Priority")
         End Set
     End Property
@@ -659,7 +659,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Reason As String
         Get
@@ -667,7 +667,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("Reason")
-            _Reason = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _Reason = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("Reason")
         End Set
     End Property
@@ -675,7 +675,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Ref_no As String
         Get
@@ -683,7 +683,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("Ref_no")
-            _Ref_no = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _Ref_no = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("Ref_no")
         End Set
     End Property
@@ -691,7 +691,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ReleasedBy_ID As Global.System.Nullable(Of Integer)
         Get
@@ -702,7 +702,7 @@ Public Class WorkOrd
             ' ReleasedBy_ID and ReleaseTime are set independently, and nothing here keeps them
             ' together. A record can carry one without the other, so code reading them should not
             ' assume both are present.
-            _ReleasedBy_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _ReleasedBy_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("ReleasedBy_ID")
         End Set
     End Property
@@ -710,7 +710,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ReleaseTime As Global.System.Nullable(Of Date)
         Get
@@ -721,7 +721,7 @@ Public Class WorkOrd
             ' The Date is stored exactly as given. No conversion between local time and UTC
             ' happens here, so mixing values with different DateTime.Kind in one record is left to
             ' the callers. This applies equally to SchedTime, WRecTime and WUserDate.
-            _ReleaseTime = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _ReleaseTime = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("ReleaseTime")
         End Set
     End Property
@@ -729,7 +729,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Req_by As Global.System.Nullable(Of Integer)
         Get
@@ -737,7 +737,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("Req_by")
-            _Req_by = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _Req_by = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("Req_by")
         End Set
     End Property
@@ -745,7 +745,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ReqTruckType As Global.System.Nullable(Of Integer)
         Get
@@ -753,7 +753,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("ReqTruckType")
-            _ReqTruckType = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _ReqTruckType = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("ReqTruckType")
         End Set
     End Property
@@ -761,7 +761,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property RequestSource As String
         Get
@@ -769,7 +769,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("RequestSource")
-            _RequestSource = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _RequestSource = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("RequestSource")
         End Set
     End Property
@@ -777,7 +777,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SchedTime As Global.System.Nullable(Of Date)
         Get
@@ -788,7 +788,7 @@ Public Class WorkOrd
             ' SchedTime is nullable, so a work order with no scheduled time holds Nothing rather
             ' than a default date. Code reading it should test HasValue rather than compare with
             ' Date.MinValue.
-            _SchedTime = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _SchedTime = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("SchedTime")
         End Set
     End Property
@@ -796,7 +796,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Tag As String
         Get
@@ -804,7 +804,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("Tag")
-            _Tag = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _Tag = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("Tag")
         End Set
     End Property
@@ -812,7 +812,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property TagState As String
         Get
@@ -820,7 +820,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("TagState")
-            _TagState = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _TagState = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("TagState")
         End Set
     End Property
@@ -828,7 +828,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VColor As String
         Get
@@ -836,7 +836,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VColor")
-            _VColor = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VColor = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VColor")
         End Set
     End Property
@@ -844,7 +844,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VehLookup_ID As Global.System.Nullable(Of Integer)
         Get
@@ -852,7 +852,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("VehLookup_ID")
-            _VehLookup_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _VehLookup_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("VehLookup_ID")
         End Set
     End Property
@@ -860,7 +860,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VkeyLoc As String
         Get
@@ -868,7 +868,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VkeyLoc")
-            _VkeyLoc = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VkeyLoc = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VkeyLoc")
         End Set
     End Property
@@ -876,7 +876,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VMake As String
         Get
@@ -884,7 +884,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VMake")
-            _VMake = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VMake = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VMake")
         End Set
     End Property
@@ -892,7 +892,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VModel As String
         Get
@@ -900,7 +900,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VModel")
-            _VModel = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VModel = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VModel")
         End Set
     End Property
@@ -908,7 +908,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VNumber As String
         Get
@@ -916,7 +916,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VNumber")
-            _VNumber = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VNumber = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VNumber")
         End Set
     End Property
@@ -924,7 +924,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VOdometer As String
         Get
@@ -932,7 +932,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VOdometer")
-            _VOdometer = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VOdometer = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VOdometer")
         End Set
     End Property
@@ -940,7 +940,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VSerial As String
         Get
@@ -948,7 +948,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VSerial")
-            _VSerial = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VSerial = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VSerial")
         End Set
     End Property
@@ -956,7 +956,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VStyle As String
         Get
@@ -964,7 +964,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("VStyle")
-            _VStyle = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _VStyle = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("VStyle")
         End Set
     End Property
@@ -972,7 +972,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property VYear As Global.System.Nullable(Of Integer)
         Get
@@ -983,7 +983,7 @@ Public Class WorkOrd
             ' VYear accepts any Integer, including 0 and negative numbers, because nothing in this
             ' setter checks a range. A year that is unknown should be left as Nothing, not set to
             ' 0.
-            _VYear = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _VYear = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("VYear")
         End Set
     End Property
@@ -991,7 +991,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WOFlags As Global.System.Nullable(Of Integer)
         Get
@@ -1003,7 +1003,7 @@ Public Class WorkOrd
             ' Nothing in Visual Basic. For example, (WOFlags And 4) <> 0 is not True when the
             ' value is Nothing, so an If on it skips its body. GetValueOrDefault() turns Nothing
             ' into 0 where that is wanted.
-            _WOFlags = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WOFlags = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WOFlags")
         End Set
     End Property
@@ -1011,7 +1011,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Work_no As String
         Get
@@ -1019,7 +1019,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("Work_no")
-            _Work_no = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _Work_no = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("Work_no")
         End Set
     End Property
@@ -1027,7 +1027,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WorkOrd_id As Integer
         Get
@@ -1041,7 +1041,7 @@ Public Class WorkOrd
             ReportPropertyChanging("WorkOrd_id")
             ' The key is a plain Integer, not nullable, so it can never be Nothing. An object
             ' whose key was never assigned carries 0.
-            _WorkOrd_id = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WorkOrd_id = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WorkOrd_id")
         End Set
     End Property
@@ -1053,7 +1053,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WorkOrdRem As String
         Get
@@ -1061,7 +1061,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("WorkOrdRem")
-            _WorkOrdRem = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _WorkOrdRem = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("WorkOrdRem")
         End Set
     End Property
@@ -1069,7 +1069,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WRecTime As Global.System.Nullable(Of Date)
         Get
@@ -1077,7 +1077,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Date))
             ReportPropertyChanging("WRecTime")
-            _WRecTime = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WRecTime = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WRecTime")
         End Set
     End Property
@@ -1085,7 +1085,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserBit As Global.System.Nullable(Of Boolean)
         Get
@@ -1095,7 +1095,7 @@ Public Class WorkOrd
             ReportPropertyChanging("WUserBit")
             ' WUserBit has the same three states as the other nullable Boolean properties. An If
             ' on a Nothing value skips its body for both True and Not tests.
-            _WUserBit = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WUserBit = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WUserBit")
         End Set
     End Property
@@ -1103,7 +1103,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserChar1 As String
         Get
@@ -1111,7 +1111,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("WUserChar1")
-            _WUserChar1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _WUserChar1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("WUserChar1")
         End Set
     End Property
@@ -1119,7 +1119,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserChar2 As String
         Get
@@ -1127,7 +1127,7 @@ Public Class WorkOrd
         End Get
         Set(value As String)
             ReportPropertyChanging("WUserChar2")
-            _WUserChar2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
+            _WUserChar2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True)
             ReportPropertyChanged("WUserChar2")
         End Set
     End Property
@@ -1135,7 +1135,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserDate As Global.System.Nullable(Of Date)
         Get
@@ -1143,7 +1143,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Date))
             ReportPropertyChanging("WUserDate")
-            _WUserDate = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WUserDate = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WUserDate")
         End Set
     End Property
@@ -1151,7 +1151,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserDict1 As Global.System.Nullable(Of Integer)
         Get
@@ -1161,7 +1161,7 @@ Public Class WorkOrd
             ReportPropertyChanging("WUserDict1")
             ' WUserDict1 is a nullable Integer that keeps Nothing apart from 0. The setter accepts
             ' any Integer, and nothing here checks it against another table.
-            _WUserDict1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WUserDict1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WUserDict1")
         End Set
     End Property
@@ -1169,7 +1169,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserDict2 As Global.System.Nullable(Of Integer)
         Get
@@ -1177,7 +1177,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("WUserDict2")
-            _WUserDict2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WUserDict2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WUserDict2")
         End Set
     End Property
@@ -1185,7 +1185,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserReal1 As Global.System.Nullable(Of Single)
         Get
@@ -1196,7 +1196,7 @@ Public Class WorkOrd
             ' Single rounds to about 7 significant digits. For example, 123456.78 falls where
             ' neighbouring values are 0.0078125 apart, so it is stored and read back as
             ' 123456.78125.
-            _WUserReal1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WUserReal1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WUserReal1")
         End Set
     End Property
@@ -1204,7 +1204,7 @@ Public Class WorkOrd
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(),
     Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property WUserReal2 As Global.System.Nullable(Of Single)
         Get
@@ -1212,7 +1212,7 @@ Public Class WorkOrd
         End Get
         Set(value As Global.System.Nullable(Of Single))
             ReportPropertyChanging("WUserReal2")
-            _WUserReal2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            _WUserReal2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             ReportPropertyChanged("WUserReal2")
         End Set
     End Property
