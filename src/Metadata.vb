@@ -7,6 +7,28 @@ Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
 <Assembly: EdmSchemaAttribute("9d9286e9-370f-44df-bc75-b345d5a79a26")> 
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "AccountPaymentMethodsLineItems", "AccountPaymentMethods", RelationshipMultiplicity.ZeroOrOne, GetType(AccountPaymentMethods), "LineItems", RelationshipMultiplicity.Many, GetType(LineItems))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "AccountServicesLineItems", "AccountServices", RelationshipMultiplicity.ZeroOrOne, GetType(AccountServices), "LineItems", RelationshipMultiplicity.Many, GetType(LineItems))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountManagers_Accounts", "Accounts", RelationshipMultiplicity.ZeroOrOne, GetType(Accounts), "AccountManagers", RelationshipMultiplicity.Many, GetType(AccountManagers))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountManagers_AdminUsers", "AdminUsers", RelationshipMultiplicity.ZeroOrOne, GetType(AdminUsers), "AccountManagers", RelationshipMultiplicity.Many, GetType(AccountManagers))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountPaymentMethods_Accounts", "Accounts", RelationshipMultiplicity.ZeroOrOne, GetType(Accounts), "AccountPaymentMethods", RelationshipMultiplicity.Many, GetType(AccountPaymentMethods))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountPaymentMethods_Addresses", "Addresses", RelationshipMultiplicity.ZeroOrOne, GetType(Addresses), "AccountPaymentMethods", RelationshipMultiplicity.Many, GetType(AccountPaymentMethods))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountPaymentMethods_Contacts", "Contacts", RelationshipMultiplicity.ZeroOrOne, GetType(Contacts), "AccountPaymentMethods", RelationshipMultiplicity.Many, GetType(AccountPaymentMethods))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountServices_AccountPaymentMethods1", "AccountPaymentMethods", RelationshipMultiplicity.ZeroOrOne, GetType(AccountPaymentMethods), "AccountServices", RelationshipMultiplicity.Many, GetType(AccountServices))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountServices_AccountServiceStatus", "AccountServiceStatus", RelationshipMultiplicity.ZeroOrOne, GetType(AccountServiceStatus), "AccountServices", RelationshipMultiplicity.Many, GetType(AccountServices))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountServices_Accounts", "Accounts", RelationshipMultiplicity.ZeroOrOne, GetType(Accounts), "AccountServices", RelationshipMultiplicity.Many, GetType(AccountServices))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AccountServices_Service", "Service", RelationshipMultiplicity.ZeroOrOne, GetType(Service), "AccountServices", RelationshipMultiplicity.Many, GetType(AccountServices))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Accounts_Addresses", "Addresses", RelationshipMultiplicity.ZeroOrOne, GetType(Addresses), "Accounts", RelationshipMultiplicity.Many, GetType(Accounts))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Accounts_Addresses1", "Addresses", RelationshipMultiplicity.ZeroOrOne, GetType(Addresses), "Accounts", RelationshipMultiplicity.Many, GetType(Accounts))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Accounts_Contacts", "Contacts", RelationshipMultiplicity.ZeroOrOne, GetType(Contacts), "Accounts", RelationshipMultiplicity.Many, GetType(Accounts))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_AdminUsers_Contacts", "Contacts", RelationshipMultiplicity.ZeroOrOne, GetType(Contacts), "AdminUsers", RelationshipMultiplicity.Many, GetType(AdminUsers))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Invoices_Accounts", "Accounts", RelationshipMultiplicity.ZeroOrOne, GetType(Accounts), "Invoices", RelationshipMultiplicity.Many, GetType(Invoices))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_LineItems_Invoices", "Invoices", RelationshipMultiplicity.ZeroOrOne, GetType(Invoices), "LineItems", RelationshipMultiplicity.Many, GetType(LineItems))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_ServicePricing_Service", "Service", RelationshipMultiplicity.ZeroOrOne, GetType(Service), "ServicePricing", RelationshipMultiplicity.Many, GetType(ServicePricing))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Service_BillingCycle1", "BillingCycle", RelationshipMultiplicity.ZeroOrOne, GetType(BillingCycle), "Service", RelationshipMultiplicity.Many, GetType(Service))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Transactions_Accounts", "Accounts", RelationshipMultiplicity.ZeroOrOne, GetType(Accounts), "Transactions", RelationshipMultiplicity.Many, GetType(Transactions))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Transactions_Invoices", "Invoices", RelationshipMultiplicity.ZeroOrOne, GetType(Invoices), "Transactions", RelationshipMultiplicity.Many, GetType(Transactions))>
+<Assembly: EdmRelationshipAttribute("AccountDBModel", "FK_Transactions_TransactionType", "TransactionType", RelationshipMultiplicity.ZeroOrOne, GetType(TransactionType), "Transactions", RelationshipMultiplicity.Many, GetType(Transactions))>
 
 #Region "Contexts"
 
