@@ -32,6 +32,255 @@ Imports System.Xml.Serialization
 
 #Region "Contexts"
 
+Public Partial Class AccountDBEntities
+    Inherits ObjectContext
+    #Region "Constructors"
+
+    ''' <summary>
+    ''' Initializes a new AccountDBEntities object using the connection string found in the 'AccountDBEntities' section of the application configuration file.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New("name=AccountDBEntities", "AccountDBEntities")
+        OnContextCreated
+    End Sub
+
+    ''' <summary>
+    ''' Initialize a new AccountDBEntities object.
+    ''' </summary>
+    Public Sub New(connectionString As String)
+        MyBase.New((connectionString), "AccountDBEntities")
+        OnContextCreated
+    End Sub
+
+    ''' <summary>
+    ''' Initialize a new AccountDBEntities object.
+    ''' </summary>
+    Public Sub New(connection As EntityConnection)
+        MyBase.New((connection), "AccountDBEntities")
+        OnContextCreated
+    End Sub
+
+    #End Region
+
+    #Region "Partial Methods"
+
+    Partial Private Sub OnContextCreated()
+    End Sub
+
+    #End Region
+
+    Public ReadOnly Property Accounts() As ObjectQuery(Of Accounts)
+        Get
+            If (Me._Accounts Is Nothing) Then
+                Me._Accounts = MyBase.CreateQuery(Of Accounts)("[Accounts]")
+            End If
+            Return Me._Accounts
+        End Get
+    End Property
+    Private _Accounts As ObjectQuery(Of Accounts)
+
+    Public ReadOnly Property AccountPaymentMethods() As ObjectQuery(Of AccountPaymentMethods)
+        Get
+            If (Me._AccountPaymentMethods Is Nothing) Then
+                Me._AccountPaymentMethods = MyBase.CreateQuery(Of AccountPaymentMethods)("[AccountPaymentMethods]")
+            End If
+            Return Me._AccountPaymentMethods
+        End Get
+    End Property
+    Private _AccountPaymentMethods As ObjectQuery(Of AccountPaymentMethods)
+
+    Public ReadOnly Property AccountServices() As ObjectQuery(Of AccountServices)
+        Get
+            If (Me._AccountServices Is Nothing) Then
+                Me._AccountServices = MyBase.CreateQuery(Of AccountServices)("[AccountServices]")
+            End If
+            Return Me._AccountServices
+        End Get
+    End Property
+    Private _AccountServices As ObjectQuery(Of AccountServices)
+
+    Public ReadOnly Property AccountServiceStatus() As ObjectQuery(Of AccountServiceStatus)
+        Get
+            If (Me._AccountServiceStatus Is Nothing) Then
+                Me._AccountServiceStatus = MyBase.CreateQuery(Of AccountServiceStatus)("[AccountServiceStatus]")
+            End If
+            Return Me._AccountServiceStatus
+        End Get
+    End Property
+    Private _AccountServiceStatus As ObjectQuery(Of AccountServiceStatus)
+
+    Public ReadOnly Property Addresses() As ObjectQuery(Of Addresses)
+        Get
+            If (Me._Addresses Is Nothing) Then
+                Me._Addresses = MyBase.CreateQuery(Of Addresses)("[Addresses]")
+            End If
+            Return Me._Addresses
+        End Get
+    End Property
+    Private _Addresses As ObjectQuery(Of Addresses)
+
+    Public ReadOnly Property AdminUsers() As ObjectQuery(Of AdminUsers)
+        Get
+            If (Me._AdminUsers Is Nothing) Then
+                Me._AdminUsers = MyBase.CreateQuery(Of AdminUsers)("[AdminUsers]")
+            End If
+            Return Me._AdminUsers
+        End Get
+    End Property
+    Private _AdminUsers As ObjectQuery(Of AdminUsers)
+
+    Public ReadOnly Property AccountManagers() As ObjectQuery(Of AccountManagers)
+        Get
+            If (Me._AccountManagers Is Nothing) Then
+                Me._AccountManagers = MyBase.CreateQuery(Of AccountManagers)("[AccountManagers]")
+            End If
+            Return Me._AccountManagers
+        End Get
+    End Property
+    Private _AccountManagers As ObjectQuery(Of AccountManagers)
+
+    Public ReadOnly Property BillingCycle() As ObjectQuery(Of BillingCycle)
+        Get
+            If (Me._BillingCycle Is Nothing) Then
+                Me._BillingCycle = MyBase.CreateQuery(Of BillingCycle)("[BillingCycle]")
+            End If
+            Return Me._BillingCycle
+        End Get
+    End Property
+    Private _BillingCycle As ObjectQuery(Of BillingCycle)
+
+    Public ReadOnly Property Contacts() As ObjectQuery(Of Contacts)
+        Get
+            If (Me._Contacts Is Nothing) Then
+                Me._Contacts = MyBase.CreateQuery(Of Contacts)("[Contacts]")
+            End If
+            Return Me._Contacts
+        End Get
+    End Property
+    Private _Contacts As ObjectQuery(Of Contacts)
+
+    Public ReadOnly Property Service() As ObjectQuery(Of Service)
+        Get
+            If (Me._Service Is Nothing) Then
+                Me._Service = MyBase.CreateQuery(Of Service)("[Service]")
+            End If
+            Return Me._Service
+        End Get
+    End Property
+    Private _Service As ObjectQuery(Of Service)
+
+    Public ReadOnly Property ServicePricing() As ObjectQuery(Of ServicePricing)
+        Get
+            If (Me._ServicePricing Is Nothing) Then
+                Me._ServicePricing = MyBase.CreateQuery(Of ServicePricing)("[ServicePricing]")
+            End If
+            Return Me._ServicePricing
+        End Get
+    End Property
+    Private _ServicePricing As ObjectQuery(Of ServicePricing)
+
+    Public ReadOnly Property Invoices() As ObjectQuery(Of Invoices)
+        Get
+            If (Me._Invoices Is Nothing) Then
+                Me._Invoices = MyBase.CreateQuery(Of Invoices)("[Invoices]")
+            End If
+            Return Me._Invoices
+        End Get
+    End Property
+    Private _Invoices As ObjectQuery(Of Invoices)
+
+    Public ReadOnly Property LineItems() As ObjectQuery(Of LineItems)
+        Get
+            If (Me._LineItems Is Nothing) Then
+                Me._LineItems = MyBase.CreateQuery(Of LineItems)("[LineItems]")
+            End If
+            Return Me._LineItems
+        End Get
+    End Property
+    Private _LineItems As ObjectQuery(Of LineItems)
+
+    Public ReadOnly Property TransactionType() As ObjectQuery(Of TransactionType)
+        Get
+            If (Me._TransactionType Is Nothing) Then
+                Me._TransactionType = MyBase.CreateQuery(Of TransactionType)("[TransactionType]")
+            End If
+            Return Me._TransactionType
+        End Get
+    End Property
+    Private _TransactionType As ObjectQuery(Of TransactionType)
+
+    Public ReadOnly Property Transactions() As ObjectQuery(Of Transactions)
+        Get
+            If (Me._Transactions Is Nothing) Then
+                Me._Transactions = MyBase.CreateQuery(Of Transactions)("[Transactions]")
+            End If
+            Return Me._Transactions
+        End Get
+    End Property
+    Private _Transactions As ObjectQuery(Of Transactions)
+
+    Public Sub AddToAccounts(accounts As Accounts)
+        MyBase.AddObject("Accounts", accounts)
+    End Sub
+
+    Public Sub AddToAccountPaymentMethods(accountPaymentMethods As AccountPaymentMethods)
+        MyBase.AddObject("AccountPaymentMethods", accountPaymentMethods)
+    End Sub
+
+    Public Sub AddToAccountServices(accountServices As AccountServices)
+        MyBase.AddObject("AccountServices", accountServices)
+    End Sub
+
+    Public Sub AddToAccountServiceStatus(accountServiceStatus As AccountServiceStatus)
+        MyBase.AddObject("AccountServiceStatus", accountServiceStatus)
+    End Sub
+
+    Public Sub AddToAddresses(addresses As Addresses)
+        MyBase.AddObject("Addresses", addresses)
+    End Sub
+
+    Public Sub AddToAdminUsers(adminUsers As AdminUsers)
+        MyBase.AddObject("AdminUsers", adminUsers)
+    End Sub
+
+    Public Sub AddToAccountManagers(accountManagers As AccountManagers)
+        MyBase.AddObject("AccountManagers", accountManagers)
+    End Sub
+
+    Public Sub AddToBillingCycle(billingCycle As BillingCycle)
+        MyBase.AddObject("BillingCycle", billingCycle)
+    End Sub
+
+    Public Sub AddToContacts(contacts As Contacts)
+        MyBase.AddObject("Contacts", contacts)
+    End Sub
+
+    Public Sub AddToService(service As Service)
+        MyBase.AddObject("Service", service)
+    End Sub
+
+    Public Sub AddToServicePricing(servicePricing As ServicePricing)
+        MyBase.AddObject("ServicePricing", servicePricing)
+    End Sub
+
+    Public Sub AddToInvoices(invoices As Invoices)
+        MyBase.AddObject("Invoices", invoices)
+    End Sub
+
+    Public Sub AddToLineItems(lineItems As LineItems)
+        MyBase.AddObject("LineItems", lineItems)
+    End Sub
+
+    Public Sub AddToTransactionType(transactionType As TransactionType)
+        MyBase.AddObject("TransactionType", transactionType)
+    End Sub
+
+    Public Sub AddToTransactions(transactions As Transactions)
+        MyBase.AddObject("Transactions", transactions)
+    End Sub
+
+End Class
+
 #End Region
 
 #Region "Entities"
