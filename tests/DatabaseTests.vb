@@ -146,10 +146,10 @@ Public Class DatabaseTests
         End Using
         Using ctx As New AccountDBEntities()
             Dim account As Accounts = ctx.Accounts.Include("Contacts.AdminUsers.AccountManagers").Include("Addresses").Include("Addresses1").Where(Function(a) a.AccountId = 41).Single()
-            Dim method As AccountPaymentMethods = ctx.AccountPaymentMethods.Include("Accounts").Include("Addresses").Include("Contacts").Include("LineItems").Single()
+            Dim method As AccountPaymentMethods = ctx.AccountPaymentMethods.Include("Accounts").Include("Addresses").Include("Contacts").Include("LineItems").Where(Function(m) m.AccountPaymentMethodId = 41).Single()
             Dim accountService As AccountServices = ctx.AccountServices.Include("Accounts").Include("AccountPaymentMethods").Include("AccountServiceStatus").Include("LineItems").
-                Include("Service.BillingCycle").Include("Service.ServicePricing").Single()
-            Dim payment As Transactions = ctx.Transactions.Include("Accounts").Include("Invoices.Accounts").Include("Invoices.LineItems").Include("TransactionType").Single()
+                Include("Service.BillingCycle").Include("Service.ServicePricing").Where(Function(s) s.AccountServiceId = 41).Single()
+            Dim payment As Transactions = ctx.Transactions.Include("Accounts").Include("Invoices.Accounts").Include("Invoices.LineItems").Include("TransactionType").Where(Function(t) t.TransactionId = 41).Single()
             Assert.Equal({"1 Main St", "2 Bill Rd", "Ann"}, {account.Addresses.Line1, account.Addresses1.Line1, account.Contacts.FirstName})
             Assert.Equal({"2 Bill Rd", "Ann"}, {method.Addresses.Line1, method.Contacts.FirstName})
             Assert.Equal({"Towing", "Monthly", "Base", "Active", "Credit"}, {accountService.Service.Name, accountService.Service.BillingCycle.Name,
