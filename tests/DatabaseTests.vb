@@ -5,6 +5,7 @@ Public Class DatabaseTests
         Using ctx As New DACompanyEntities()
             Dim company As CompanyInfo = CompanyInfo.CreateCompanyInfo(11)
             company.CompanyName = "Zürich Abschlepp"
+            company.CoLat = 40.123456F
             ctx.AddToCompanyInfo(company)
             ctx.AddToWorkOrd(WorkOrd.CreateWorkOrd(11, 12))
             ctx.SaveChanges()
@@ -13,6 +14,7 @@ Public Class DatabaseTests
             Dim company As CompanyInfo = ctx.CompanyInfo.Where(Function(c) c.Company_ID = 11).Single()
             Dim order As WorkOrd = ctx.WorkOrd.Where(Function(w) w.WorkOrd_id = 12).Single()
             Assert.Equal({"Zürich Abschlepp", "11"}, {company.CompanyName, CStr(order.Company_ID)})
+            Assert.Equal(40.123456F, company.CoLat.Value)
             company.CoCity = "Bern"
             order.VMake = "Ford"
             ctx.SaveChanges()
@@ -71,7 +73,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub DAAdminEntitiesAddsReadsChangesAndDeletes()
-        Dim day As New Date(2026, 5, 6, 7, 8, 9)
+        Dim day As New Date(2026, 5, 6, 7, 8, 9, 250)
         Using ctx As New DAAdminEntities()
             ctx.AddToDACompany(DACompany.CreateDACompany(31, True))
             ctx.AddToDAUser(DAUser.CreateDAUser("secret", False, 32))
@@ -82,7 +84,7 @@ Public Class DatabaseTests
             Dim company As DACompany = ctx.DACompany.Where(Function(c) c.BSCompany_ID = 31).Single()
             Dim user As DAUser = ctx.DAUser.Where(Function(u) u.User_ID = 32).Single()
             Dim log As LocateLog = ctx.LocateLog.Where(Function(l) l.LocateLogId = 33).Single()
-            Assert.Equal({"True", "secret", day.ToString("s")}, {CStr(company.ServerSideGPS), user.Login_password, log.OperationDate.ToString("s")})
+            Assert.Equal({"True", "secret", day.ToString("o")}, {CStr(company.ServerSideGPS), user.Login_password, log.OperationDate.ToString("o")})
             company.ServerSideGPS = False
             user.Login_password = "changed"
             log.OperationType = "Reverse"
