@@ -25,11 +25,11 @@ Public Class AccountServiceStatus
     ''' before anything is returned.
     ''' </summary>
     Public Shared Function CreateAccountServiceStatus(ByVal accountStatusId As Integer, ByVal displayText As String, ByVal description As String) As AccountServiceStatus
-        Dim a As New AccountServiceStatus()
-        a.AccountStatusId = accountStatusId
-        a.DisplayText = displayText
-        a.Description = description
-        Return a
+        Dim accountServiceStatus As New AccountServiceStatus()
+        accountServiceStatus.AccountStatusId = accountStatusId
+        accountServiceStatus.DisplayText = displayText
+        accountServiceStatus.Description = description
+        Return accountServiceStatus
     End Function
 
     <DataMember()> _

@@ -35,13 +35,13 @@ Public Class AccountServices
     ''' and company values stay Nothing until assigned.
     ''' </summary>
     Public Shared Function CreateAccountServices(ByVal accountServiceId As Integer, ByVal bSCId As Integer, ByVal initialBillDate As DateTime, ByVal createdDate As DateTime, ByVal createdBy As Guid) As AccountServices
-        Dim a As New AccountServices()
-        a.AccountServiceId = accountServiceId
-        a.BSCId = bSCId
-        a.InitialBillDate = initialBillDate
-        a.CreatedDate = createdDate
-        a.CreatedBy = createdBy
-        Return a
+        Dim accountServices As New AccountServices()
+        accountServices.AccountServiceId = accountServiceId
+        accountServices.BSCId = bSCId
+        accountServices.InitialBillDate = initialBillDate
+        accountServices.CreatedDate = createdDate
+        accountServices.CreatedBy = createdBy
+        Return accountServices
     End Function
 
     <EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)> _

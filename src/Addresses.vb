@@ -34,16 +34,16 @@ Public Class Addresses
     ''' never returned.
     ''' </summary>
     Public Shared Function CreateAddresses(ByVal addressId As Integer, ByVal line1 As String, ByVal city As String, ByVal state As String, ByVal zip As String, ByVal createdDate As DateTime, ByVal createdBy As Guid, ByVal country As String) As Addresses
-        Dim a As New Addresses()
-        a.AddressId = addressId
-        a.Line1 = line1
-        a.City = city
-        a.State = state
-        a.Zip = zip
-        a.CreatedDate = createdDate
-        a.CreatedBy = createdBy
-        a.Country = country
-        Return a
+        Dim addresses As New Addresses()
+        addresses.AddressId = addressId
+        addresses.Line1 = line1
+        addresses.City = city
+        addresses.State = state
+        addresses.Zip = zip
+        addresses.CreatedDate = createdDate
+        addresses.CreatedBy = createdBy
+        addresses.Country = country
+        Return addresses
     End Function
 
     <EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)> _

@@ -29,11 +29,11 @@ Public Class AdminUsers
     ''' LastLogin, LoginToken and IsAccountManager start as Nothing.
     ''' </summary>
     Public Shared Function CreateAdminUsers(ByVal userId As Guid, ByVal login As String, ByVal password As String) As AdminUsers
-        Dim a As New AdminUsers()
-        a.UserId = userId
-        a.Login = login
-        a.Password = password
-        Return a
+        Dim adminUsers As New AdminUsers()
+        adminUsers.UserId = userId
+        adminUsers.Login = login
+        adminUsers.Password = password
+        Return adminUsers
     End Function
 
     <DataMember()> _

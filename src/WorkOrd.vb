@@ -14,15 +14,15 @@ Public Class WorkOrd
         ' Company_ID and the key WorkOrd_id. Every other property may stay Nothing, so these are
         ' the only values a caller must supply for a complete record. A WorkOrd built with New and
         ' never given them keeps 0 in both, and 0 cannot be told apart from a real 0.
-        Dim worOrd As New WorkOrd()
+        Dim workOrd As New WorkOrd()
         ' On a detached object the two assignments do not depend on each other, so their order
         ' does not matter.
-        worOrd.Company_ID = company_ID
-        worOrd.WorkOrd_id = workOrd_id
+        workOrd.Company_ID = company_ID
+        workOrd.WorkOrd_id = workOrd_id
         ' The returned object belongs to no context. It is saved only after a caller adds it to an
         ' ObjectContext and calls SaveChanges. Until then, the change reports from the two
         ' assignments above have no tracker to record them.
-        Return worOrd
+        Return workOrd
     End Function
     '''<summary>
     ''' No Metadata Documentation available.
