@@ -48,7 +48,7 @@ Public Partial Class AccountDBEntities
     ''' Initialize a new AccountDBEntities object.
     ''' </summary>
     Public Sub New(connectionString As String)
-        MyBase.New((connectionString), "AccountDBEntities")
+        MyBase.New(connectionString, "AccountDBEntities")
         OnContextCreated
     End Sub
 
@@ -56,7 +56,7 @@ Public Partial Class AccountDBEntities
     ''' Initialize a new AccountDBEntities object.
     ''' </summary>
     Public Sub New(connection As EntityConnection)
-        MyBase.New((connection), "AccountDBEntities")
+        MyBase.New(connection, "AccountDBEntities")
         OnContextCreated
     End Sub
 

@@ -22,7 +22,7 @@ Public Partial Class DACompanyEntities
     ''' Initialize a new DACompanyEntities object.
     ''' </summary>
     Public Sub New(connectionString As String)
-        MyBase.New((connectionString), "DACompanyEntities")
+        MyBase.New(connectionString, "DACompanyEntities")
         OnContextCreated
     End Sub
 
@@ -30,7 +30,7 @@ Public Partial Class DACompanyEntities
     ''' Initialize a new DACompanyEntities object.
     ''' </summary>
     Public Sub New(connection As EntityConnection)
-        MyBase.New((connection), "DACompanyEntities")
+        MyBase.New(connection, "DACompanyEntities")
         OnContextCreated
     End Sub
 
