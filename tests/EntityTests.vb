@@ -11,14 +11,14 @@ Public Class EntityTests
         Assert.Throws(Of ConstraintException)(Function() DAUser.CreateDAUser(Nothing, False, 3))
         Assert.Throws(Of ConstraintException)(Function() TransactionType.CreateTransactionType(2, Nothing, "Payment"))
 
-        Dim a As Accounts = Accounts.CreateAccounts(5, "Acme", day, by)
-        Assert.Equal({5, "Acme", day, by}, New Object() {a.AccountId, a.CompanyName, a.CreatedDate, a.CreatedBy})
+        Dim account As Accounts = Accounts.CreateAccounts(5, "Acme", day, by)
+        Assert.Equal({5, "Acme", day, by}, New Object() {account.AccountId, account.CompanyName, account.CreatedDate, account.CreatedBy})
         Dim address As Addresses = Addresses.CreateAddresses(6, "1 Main St", "Springfield", "IL", "62701", day, by, "US")
         Assert.Equal({"1 Main St", "Springfield", "IL", "62701", "US"}, {address.Line1, address.City, address.State, address.Zip, address.Country})
         Dim log As DDCallLog = DDCallLog.CreateDDCallLog("C1", 7, "")
         Assert.Equal({"C1", "7", ""}, {log.Contractor_ID, CStr(log.DDCall_ID), log.DDErrors})
-        Dim t As TransactionType = TransactionType.CreateTransactionType(2, "Credit", "Payment")
-        Assert.Equal({"Credit", "Payment"}, {t.TransactionType1, t.Description})
+        Dim credit As TransactionType = TransactionType.CreateTransactionType(2, "Credit", "Payment")
+        Assert.Equal({"Credit", "Payment"}, {credit.TransactionType1, credit.Description})
     End Sub
 
     <Fact>
