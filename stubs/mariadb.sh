@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Stand-in for the original SQL Server: starts a private MariaDB on 127.0.0.1:3306 when none is
-# running (data under stubs/.mariadb, git-ignored), creates the user that the App.config files
-# name and loads src/Schema.sql afresh. Needs Debian's mariadb-server.
+# running (data under stubs/.mariadb, git-ignored), creates the user that example/App.config
+# names and loads src/Schema.sql afresh. Needs Debian's mariadb-server.
 set -e
 cd "$(dirname "$0")"
 dir=$PWD/.mariadb
